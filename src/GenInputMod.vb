@@ -31,6 +31,7 @@ Public Module GenInputMod
 
         End With
 
+        EdtFrm.Dispose()
         EdtFrm = Nothing
 
         Return FinStr

@@ -18,13 +18,16 @@ Public Class GenInputModTests
     <Fact>
     Public Sub OkReturnsTheTypedText()
         Dim Seen As String = ""
+        Dim Shown As GenInputCls = Nothing
         WhenShown(Sub(Dlg)
+                      Shown = Dlg
                       Seen = Dlg.Text & "|" & Dlg.DesLbl.Text & "|" & Dlg.TxtBox.Text
                       Dlg.TxtBox.Text = "typed"
                       Dlg.AcceptButton.PerformClick()
                   End Sub)
         Assert.Equal("typed", GenInputMod.InputWindow("Prompt:", "Title", "default"))
         Assert.Equal("Title|Prompt:|default", Seen)
+        Assert.True(Shown.IsDisposed)
     End Sub
 
     <Fact>
