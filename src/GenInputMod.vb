@@ -1,7 +1,4 @@
-Imports System.Math
 Imports IntellicadMgd = IntelliCAD.ApplicationServices
-Imports IntellicadMgd13 = IntelliCAD.Geometry
-Imports IntellicadMgd15 = IntelliCAD.DatabaseServices
 
 Public Module GenInputMod
 
