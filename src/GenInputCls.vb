@@ -29,7 +29,7 @@ Public Class GenInputCls
         Me.Close()
     End Sub
 
-    Private Sub MainForm_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+    Private Sub GenInputCls_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         Me.IsInit = False
         SupGenSystem.DoEvents()
     End Sub
